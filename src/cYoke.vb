@@ -131,7 +131,7 @@ Public Class cYoke
             New System.Drawing.Point(16, 16), _
             New System.Drawing.Point(0, 16) _
             }, _
-            New Byte() {1, 1, 1} _
+            New Byte() {0, 1, 129} _
         )
         'コントロールの表示を、三角形に切り抜く
         Player.Region = New System.Drawing.Region(gp)
