@@ -21,6 +21,12 @@ Public MustInherit Class FormTest
         Next
     End Sub
 
+    Protected Shared Function Start() As MastorForm
+        Dim main As New MastorForm
+        main.Show()
+        Return main
+    End Function
+
     Protected Shared Sub Raise(target As Object, name As String, Optional e As EventArgs = Nothing)
         Dim method = target.GetType().GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic)
         method.Invoke(target, {If(e, EventArgs.Empty)})

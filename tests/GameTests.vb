@@ -103,8 +103,7 @@ Public Class GameOverTests
     Inherits FormTest
 
     <Fact> Public Sub GameOverAsksWithThePointsAndOpensTheAnsweredScreen()
-        Dim main As New MastorForm
-        main.Show()
+        Dim main = Start()
         OpenPoint = OpenFormType.cYoke
         Assert.True(Pump(Function() TypeOf main.ActiveMdiChild Is cYoke))
         For Each answered In {"Yes", "No"}

@@ -3,12 +3,6 @@ Imports System.IO
 Public Class MainWindowTests
     Inherits FormTest
 
-    Private Shared Function Start() As MastorForm
-        Dim main As New MastorForm
-        main.Show()
-        Return main
-    End Function
-
     <Fact> Public Sub StartShowsTheTitleScreen()
         Dim main = Start()
         Assert.Equal("DodgeRectangle", main.Text)
