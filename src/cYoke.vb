@@ -43,6 +43,7 @@ Public Class cYoke
         bar(Me.k) = bar1
         Me.Controls.Add(bar(Me.k))
         h += 1
+        k += 1
         GetPoint.Text = GetItemPoint
         With Watch
             .Text = .Text + 1

@@ -55,7 +55,7 @@ Public Class GameTests
 
     <Fact> Public Sub ProduceTimerAddsBarsAndCountsThem()
         Tick(game.ProduceTimer, 2)
-        Assert.Equal(2, game.Controls.OfType(Of Bar)().Count())
+        Assert.Equal({"1", "2"}, game.Controls.OfType(Of Bar)().Select(Function(b) b.Name))
         Assert.Equal("2", game.Watch.Text)
     End Sub
 
