@@ -74,8 +74,6 @@ Partial Public Class MastorForm
 
 
     Private Sub MenuItem6_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem6.Click
-        Dim sonota As New System.Diagnostics.Process
-
         System.Diagnostics.Process.Start("http://support.example/")
     End Sub
 End Class
