@@ -50,16 +50,15 @@ Public Class cYoke
         End With
     End Sub
     Private Sub MoveTimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MoveTimer.Tick
-        Dim Move As Boolean = True
         With Player
-            If RightMove = Move AndAlso .Left + .Width + 6 < 388 Then
+            If RightMove AndAlso .Left + .Width + 6 < 388 Then
                 .Left += 6
             End If
-            If LeftMove = Move AndAlso .Left - 6 > 0 Then
+            If LeftMove AndAlso .Left - 6 > 0 Then
                 .Left -= 6
             End If
             ' Without S held the player sinks 6 pixels per tick until the bottom limit.
-            If UpMove = Move Then
+            If UpMove Then
                 If .Top - 6 > 0 Then
                     .Top -= 6
                 End If
