@@ -1,6 +1,6 @@
 Option Strict On
 Module SModule
-    Public ChengePoint As Byte = CByte(0)
+    Public ChengePoint As Byte = 0
     Public GetItemPoint As Integer = 0
     Private proOpenPoint As OpenFormType
     Public Speed As Integer = 40
@@ -22,7 +22,7 @@ Module SModule
             proOpenPoint = Value
             ' Setting OpenPoint, even to its current value, restarts the five-tick black fade that
             ' the main form's timer runs to swap screens.
-            ChengePoint = CByte(5)
+            ChengePoint = 5
             'フェイドイン
         End Set
 
