@@ -23,9 +23,9 @@ Partial Public Class MastorForm
      Handles MyBase.Load
 
         ' First screen; later ones are swapped in by the timer once SModule.OpenPoint is set.
-        Dim Dialog As New Childe1
-        Dialog.MdiParent = Me
-        Dialog.Show()
+        Dim TitleScreen As New Childe1
+        TitleScreen.MdiParent = Me
+        TitleScreen.Show()
 
     End Sub
 
@@ -34,7 +34,7 @@ Partial Public Class MastorForm
     ''' label, close the current child, open the next, wait two ticks, then uncover.
     ''' </summary>
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
-        Dim Childedemo As Form
+        Dim NextScreen As Form
         Select Case SModule.ChengePoint
             Case 5
                 KR.Location = New Point(0, 0)
@@ -43,13 +43,13 @@ Partial Public Class MastorForm
             Case 3
                 Select Case SModule.OpenPoint
                     Case SModule.OpenFormType.Childe
-                        Childedemo = New Childe1
+                        NextScreen = New Childe1
                     Case SModule.OpenFormType.cYoke
-                        Childedemo = New cYoke
+                        NextScreen = New cYoke
                 End Select
 
-                Childedemo.MdiParent = Me
-                Childedemo.Show()
+                NextScreen.MdiParent = Me
+                NextScreen.Show()
             Case 0
                 KR.Left = -800
         End Select
@@ -68,8 +68,8 @@ Partial Public Class MastorForm
     End Sub
 
     Private Sub MenuItem7_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem7.Click
-        Dim ko As New Version
-        ko.Show()
+        Dim About As New Version
+        About.Show()
     End Sub
 
 
