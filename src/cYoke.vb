@@ -4,8 +4,8 @@ Public Class cYoke
     Dim LeftMove As Boolean
     Dim UpMove As Boolean
     Dim RightMove As Boolean
-    Dim h As Integer
-    Dim k As Long = 1
+    Dim SpawnsSinceSpeedUp As Integer
+    Dim BarNumber As Long = 1
     Dim bar() As Bar
 
     Public Sub New()
@@ -27,23 +27,23 @@ Public Class cYoke
             barX = barX - 400
         End If
         Dim bar1 As New Bar
-        ReDim Preserve bar(k)
+        ReDim Preserve bar(BarNumber)
         ' Every 21 spawns the bar interval drops by 2 ms; from the reset value 40 it stops at 2.
-        If h > 20 Then
+        If SpawnsSinceSpeedUp > 20 Then
             If Speed - 2 > 1 Then
                 Speed = Speed - 2
             End If
-            h = 0
+            SpawnsSinceSpeedUp = 0
         End If
-        bar1.Name = Me.k
+        bar1.Name = Me.BarNumber
         bar1.MoveTimer.Interval = Speed
         bar1.Location = New System.Drawing.Point(barX, -20)
         bar1.Size = New System.Drawing.Size(16, 16)
         bar1.BackColor = Color.Chocolate
-        bar(Me.k) = bar1
-        Me.Controls.Add(bar(Me.k))
-        h += 1
-        k += 1
+        bar(Me.BarNumber) = bar1
+        Me.Controls.Add(bar(Me.BarNumber))
+        SpawnsSinceSpeedUp += 1
+        BarNumber += 1
         GetPoint.Text = GetItemPoint
         With Watch
             .Text = .Text + 1
